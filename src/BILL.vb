@@ -1,0 +1,3 @@
+Public Class BILL
+
+End Class

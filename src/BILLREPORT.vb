@@ -1,0 +1,3 @@
+Public Class BILLREPORT
+
+End Class

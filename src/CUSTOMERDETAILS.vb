@@ -1,0 +1,5 @@
+Public Class CUSTOMERDETAILS
+
+    Public PASSFLAG As Integer
+
+End Class

@@ -1,0 +1,3 @@
+Public Class PRODUCTENTRY
+
+End Class

@@ -1,0 +1,3 @@
+Public Class STOCKDETAILS
+
+End Class
