@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 
 Public Class SALESREPORT
 
-    Dim con As New SqlClient.SqlConnection("Data Source=dbhost.example\sqlexpress01;Initial Catalog=INVOICE;Integrated Security=True")
+    Dim con As New SqlClient.SqlConnection(My.Settings.INVOICEConnectionString)
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim da As New SqlClient.SqlDataAdapter
         Dim cm As SqlClient.SqlCommand

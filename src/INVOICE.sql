@@ -1,0 +1,31 @@
+CREATE TABLE [dbo].[CUSTOMERDETAILS] (
+    [CUSTOMERID]    INT          NOT NULL PRIMARY KEY,
+    [CUSTOMERNAME]  VARCHAR (30) NOT NULL,
+    [CONTACTNUMBER] BIGINT       NOT NULL,
+    [DELETESTATUS]  INT          NULL
+);
+
+CREATE TABLE [dbo].[PRODUCTDETAILS] (
+    [PRODUCTID]    INT             NOT NULL PRIMARY KEY,
+    [PRODUCTNAME]  VARCHAR (50)    NOT NULL,
+    [PRICEPERUNIT] DECIMAL (18, 0) NOT NULL,
+    [CATEGORY]     VARCHAR (50)    NOT NULL,
+    [SUBCATEGORY]  VARCHAR (50)    NOT NULL,
+    [DISCOUNT]     INT             NOT NULL,
+    [TAX]          INT             NOT NULL,
+    [REORDERPOINT] NCHAR (10)      NULL,
+    [QUANTITY]     NCHAR (10)      NULL,
+    [PRODUCTIMAGE] IMAGE           NULL,
+    [DELETESTATUS] INT             NULL
+);
+
+CREATE TABLE [dbo].[INVOICEDETAILS] (
+    [INVOICENUMBER] INT             NOT NULL,
+    [INVOICEDATE]   DATE            NOT NULL,
+    [CUSTOMERID]    INT             NOT NULL,
+    [PRODUCTID]     INT             NOT NULL,
+    [STOCKOUTQTY]   INT             NOT NULL,
+    [TAX]           INT             NOT NULL,
+    [DISCOUNT]      INT             NOT NULL,
+    [NETAMOUNT]     DECIMAL (18, 0) NOT NULL
+);
