@@ -1,0 +1,65 @@
+' Runs the program through its own entry point on a UI thread of its own, as a user starts it,
+' and lets the tests act on its windows and read the messages that it shows.
+Imports System.Reflection
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Public Module Program
+
+    Private mainWindow As INVOICE.MDIParent1
+
+    Public Function Start() As INVOICE.MDIParent1
+        If mainWindow Is Nothing Then
+            Dim ui As New Thread(Sub() GetType(INVOICE.MDIParent1).Assembly.EntryPoint.Invoke(Nothing, {New String() {}})) With {.IsBackground = True}
+            ui.SetApartmentState(ApartmentState.STA)
+            ui.Start()
+            mainWindow = WaitFor(Function() Application.OpenForms.OfType(Of INVOICE.MDIParent1)().FirstOrDefault(Function(f) f.IsHandleCreated AndAlso f.Visible))
+        End If
+        Return mainWindow
+    End Function
+
+    Public Function WaitFor(Of T)(found As Func(Of T)) As T
+        Dim deadline As Date = Date.Now.AddSeconds(30)
+        Do
+            Dim value As T = found()
+            If value IsNot Nothing AndAlso Not Equals(value, False) Then Return value
+            If Date.Now > deadline Then Throw New TimeoutException("Waited 30 s in vain.")
+            Thread.Sleep(50)
+        Loop
+    End Function
+
+    Public Function OnUi(Of T)(work As Func(Of T)) As T
+        Return CType(Start().Invoke(work), T)
+    End Function
+
+    Public Sub OnUi(work As Action)
+        Start().Invoke(work)
+    End Sub
+
+    ' Clicks as a user does: a message box that the click shows stays open for Message to read.
+    Public Sub Click(target As Object)
+        Start().BeginInvoke(New Action(Sub() target.PerformClick()))
+        OnUi(Sub() Application.DoEvents())
+    End Sub
+
+    ' Opens a screen from the main window's menu and returns it.
+    Public Function Open(Of T As Form)(item As ToolStripMenuItem) As T
+        Dim before As Form() = OnUi(Function() Application.OpenForms.Cast(Of Form)().ToArray())
+        Click(item)
+        Return WaitFor(Function() OnUi(Function() Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) Not before.Contains(f) AndAlso f.Visible)))
+    End Function
+
+    ' The text of the message box that is open now; presses its OK.
+    Public Function Message() As String
+        Dim box As Form = WaitFor(Function() OnUi(Function() Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType().Name = "MessageBoxForm" AndAlso f.Visible)))
+        Dim text As String = CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
+        OnUi(Sub() box.DialogResult = DialogResult.OK)
+        WaitFor(Function() OnUi(Function() Not box.Visible))
+        Return text
+    End Function
+
+    Public Sub Close(screen As Form)
+        OnUi(Sub() screen.Close())
+    End Sub
+End Module
