@@ -1,5 +1,6 @@
 ' Runs the program through its own entry point on a UI thread of its own, as a user starts it,
 ' and lets the tests act on its windows and read the messages that it shows.
+Imports System.Configuration
 Imports System.Reflection
 Imports System.Threading
 
@@ -11,6 +12,11 @@ Public Module Program
 
     Public Function Start() As INVOICE.MDIParent1
         If mainWindow Is Nothing Then
+            ' Mono reads the settings from the config file of the process's entry program, which
+            ' is the test runner here: give the program the setting of its own INVOICE.exe.config.
+            Dim config As Configuration = ConfigurationManager.OpenExeConfiguration(GetType(INVOICE.MDIParent1).Assembly.Location)
+            Dim settings As ClientSettingsSection = CType(config.GetSectionGroup("applicationSettings").Sections("INVOICE.My.MySettings"), ClientSettingsSection)
+            INVOICE.My.Settings("INVOICEConnectionString") = settings.Settings.Get("INVOICEConnectionString").Value.ValueXml.InnerText
             Dim ui As New Thread(Sub() GetType(INVOICE.MDIParent1).Assembly.EntryPoint.Invoke(Nothing, {New String() {}})) With {.IsBackground = True}
             ui.SetApartmentState(ApartmentState.STA)
             ui.Start()
@@ -62,4 +68,16 @@ Public Module Program
     Public Sub Close(screen As Form)
         OnUi(Sub() screen.Close())
     End Sub
+End Module
+
+Public Module Reports
+
+    ' The rows that a ReportViewer lists now.
+    Public Function ReportLines(viewer As Control) As DataTable
+        Return OnUi(Function() CType(CType(viewer.Controls.Find("ReportGrid", True)(0), DataGridView).DataSource, DataTable))
+    End Function
+
+    Public Function NoMessage() As Boolean
+        Return OnUi(Function() Not Application.OpenForms.Cast(Of Form)().Any(Function(f) f.GetType().Name = "MessageBoxForm" AndAlso f.Visible))
+    End Function
 End Module
