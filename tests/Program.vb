@@ -65,6 +65,24 @@ Public Module Program
         Return text
     End Function
 
+    Public Sub TypeInto(boxes As TextBox(), ParamArray texts As String())
+        OnUi(Sub()
+                 For i As Integer = 0 To boxes.Length - 1
+                     boxes(i).Text = texts(i)
+                 Next
+             End Sub)
+    End Sub
+
+    ' Types a file name into the file dialog that is open now and presses its Open.
+    Public Sub ChooseFile(dialog As FileDialog, path As String)
+        Dim part As Func(Of String, Object) = Function(name) GetType(FileDialog).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog)
+        WaitFor(Function() OnUi(Function() CType(part("form"), Form).Visible))
+        OnUi(Sub()
+                 CType(part("fileNameComboBox"), ComboBox).Text = path
+                 CType(part("openSaveButton"), Button).PerformClick()
+             End Sub)
+    End Sub
+
     Public Sub Close(screen As Form)
         OnUi(Sub() screen.Close())
     End Sub
