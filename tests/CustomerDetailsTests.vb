@@ -37,8 +37,7 @@ Public Class CustomerDetailsTests
     <Fact>
     Public Sub ExistingCustomerIsUpdatedThenDeletedOutOfTheList()
         Dim main As INVOICE.MDIParent1 = Start()
-        Dim id As Integer = Customers().Select(Function(r) r.CUSTOMERID).DefaultIfEmpty(0).Max() + 1
-        Call New CUSTOMERDETAILSTableAdapter().Insert(id, "RAVI", 12345L, 0)
+        Dim id As Integer = NewCustomer("RAVI")
         Dim form As INVOICE.CUSTOMERDETAILS = Open(Of INVOICE.CUSTOMERDETAILS)(main.EXISTINGCUSTOMERToolStripMenuItem)
         OnUi(Sub() form.ComboBox1.SelectedValue = id)
         Assert.Equal({id.ToString(), "RAVI", "12345"}, {form.TextBox1.Text, form.TextBox2.Text, form.TextBox3.Text})

@@ -99,3 +99,25 @@ Public Module Reports
         Return OnUi(Function() Not Application.OpenForms.Cast(Of Form)().Any(Function(f) f.GetType().Name = "MessageBoxForm" AndAlso f.Visible))
     End Function
 End Module
+
+' Rows that a test starts from, written with the program's own table adapters.
+Public Module TestData
+
+    Public Function NewCustomer(name As String) As Integer
+        Dim customers As New INVOICE.INVOICEDataSetTableAdapters.CUSTOMERDETAILSTableAdapter()
+        Dim id As Integer = customers.GetData().Select(Function(r) r.CUSTOMERID).DefaultIfEmpty(0).Max() + 1
+        customers.Insert(id, name, 12345L, 0)
+        Return id
+    End Function
+
+    Public Function NewProduct(name As String, price As Decimal, discount As Integer, tax As Integer, quantity As Integer) As Integer
+        Dim products As New INVOICE.INVOICEDataSetTableAdapters.PRODUCTDETAILSTableAdapter()
+        Dim id As Integer = products.GetData().Select(Function(r) r.PRODUCTID).DefaultIfEmpty(0).Max() + 1
+        products.Insert(id, name, price, "STATIONERY", "WRITING", discount, tax, "5", quantity.ToString(), Nothing, 0)
+        Return id
+    End Function
+
+    Public Function Product(id As Integer) As INVOICE.INVOICEDataSet.PRODUCTDETAILSRow
+        Return New INVOICE.INVOICEDataSetTableAdapters.PRODUCTDETAILSTableAdapter().GetData().FindByPRODUCTID(id)
+    End Function
+End Module

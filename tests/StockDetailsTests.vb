@@ -1,13 +1,9 @@
-Imports INVOICE.INVOICEDataSetTableAdapters
-
 Public Class StockDetailsTests
 
     <Fact>
     Public Sub AQuantityChangedInTheGridIsSaved()
         Dim main As INVOICE.MDIParent1 = Start()
-        Dim products As New PRODUCTDETAILSTableAdapter()
-        Dim id As Integer = products.GetData().Select(Function(r) r.PRODUCTID).DefaultIfEmpty(0).Max() + 1
-        products.Insert(id, "INK", 40D, "STATIONERY", "WRITING", 0, 0, "5", "8", Nothing, 0)
+        Dim id As Integer = NewProduct("INK", 40D, 0, 0, 8)
         Dim form As INVOICE.STOCKDETAILS = Open(Of INVOICE.STOCKDETAILS)(main.STOCKDETAILSToolStripMenuItem)
         Assert.Equal({"PRODUCT ID", "PRODUCT NAME", "CATEGORY", "SUBCATEGORY", "PRICE PER UNIT", "QUANTITY", "REORDER POINT"},
                      OnUi(Function() form.DataGridView1.Columns.Cast(Of DataGridViewColumn)().Select(Function(c) c.HeaderText).ToArray()))
@@ -17,7 +13,7 @@ Public Class StockDetailsTests
              End Sub)
         Click(form.Button1)
         Assert.Equal("STOCK SAVED", Message())
-        Assert.Equal("50", products.GetData().FindByPRODUCTID(id).QUANTITY.Trim())
+        Assert.Equal("50", Product(id).QUANTITY.Trim())
         Close(form)
     End Sub
 End Class
