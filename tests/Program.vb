@@ -104,6 +104,7 @@ End Module
 Public Module TestData
 
     Public Function NewCustomer(name As String) As Integer
+        Start()
         Dim customers As New INVOICE.INVOICEDataSetTableAdapters.CUSTOMERDETAILSTableAdapter()
         Dim id As Integer = customers.GetData().Select(Function(r) r.CUSTOMERID).DefaultIfEmpty(0).Max() + 1
         customers.Insert(id, name, 12345L, 0)
@@ -111,6 +112,7 @@ Public Module TestData
     End Function
 
     Public Function NewProduct(name As String, price As Decimal, discount As Integer, tax As Integer, quantity As Integer) As Integer
+        Start()
         Dim products As New INVOICE.INVOICEDataSetTableAdapters.PRODUCTDETAILSTableAdapter()
         Dim id As Integer = products.GetData().Select(Function(r) r.PRODUCTID).DefaultIfEmpty(0).Max() + 1
         products.Insert(id, name, price, "STATIONERY", "WRITING", discount, tax, "5", quantity.ToString(), Nothing, 0)
