@@ -58,14 +58,20 @@ Module SqlServer
                     Dim message As Byte() = ReadMessage(stream, type)
                     If message Is Nothing Then Exit Do
                     Dim reply As New Reply()
-                    Select Case type
-                        Case &H12 : PreLogin(reply)
-                        Case &H10 : Login(reply)
-                        Case &H1 : Batch(message, reply)
-                        Case &H3 : Rpc(message, reply)
-                        Case &H6 : reply.Done(&HFD, &H20, 0, 0)
-                        Case Else : reply.SqlError("Unsupported TDS message type " & type & ".") : reply.Done(&HFD, &H2, 0, 0)
-                    End Select
+                    Try
+                        Select Case type
+                            Case &H12 : PreLogin(reply)
+                            Case &H10 : Login(reply)
+                            Case &H1 : Batch(message, reply)
+                            Case &H3 : Rpc(message, reply)
+                            Case &H6 : reply.Done(&HFD, &H20, 0, 0)
+                            Case Else : Throw New NotSupportedException("Unsupported TDS message type " & type & ".")
+                        End Select
+                    Catch ex As Exception
+                        reply = New Reply()
+                        reply.SqlError(ex.Message)
+                        reply.Done(&HFD, &H2, 0, 0)
+                    End Try
                     reply.Send(stream)
                 Loop
             End Using
