@@ -31,12 +31,11 @@ Public Class BILL
     ' ADD: one line of the picked product; its NETAMOUNT is quantity x PRICEPERUNIT, less DISCOUNT %
     ' of that, plus TAX % of what is left.
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim current As DataRowView = TryCast(PRODUCTDETAILSBindingSource.Current, DataRowView)
-        If current Is Nothing Then
+        If ComboBox2.SelectedValue Is Nothing Then
             MessageBox.Show("CHOOSE A PRODUCT")
             Return
         End If
-        Dim product As INVOICEDataSet.PRODUCTDETAILSRow = CType(current.Row, INVOICEDataSet.PRODUCTDETAILSRow)
+        Dim product As INVOICEDataSet.PRODUCTDETAILSRow = Me.INVOICEDataSet.PRODUCTDETAILS.FindByPRODUCTID(CInt(ComboBox2.SelectedValue))
         Dim inBill As Integer = Me.INVOICEDataSet.INVOICEDETAILS.Where(Function(line) line.PRODUCTID = product.PRODUCTID).Sum(Function(line) line.STOCKOUTQTY)
         Dim quantity As Integer
         If Not Integer.TryParse(TextBox2.Text, quantity) OrElse quantity <= 0 Then
