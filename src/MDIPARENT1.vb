@@ -40,9 +40,8 @@ Public Class MDIParent1
         MessageBox.Show("LOGGING OUT")
         Me.UseWaitCursor = True
 
-        ' Hide does not close this form, end the application, or close screens already opened from
-        ' the menu.
-        Me.Hide()
+        ' Closing the main window ends the application and the screens opened from the menu.
+        Me.Close()
 
     End Sub
 

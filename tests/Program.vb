@@ -9,17 +9,18 @@ Imports System.Threading
 Public Module Program
 
     Private mainWindow As INVOICE.MDIParent1
+    Public UiThread As Thread
 
     Public Function Start() As INVOICE.MDIParent1
-        If mainWindow Is Nothing Then
+        If mainWindow Is Nothing OrElse mainWindow.IsDisposed Then
             ' Mono reads the settings from the config file of the process's entry program, which
             ' is the test runner here: give the program the setting of its own INVOICE.exe.config.
             Dim config As Configuration = ConfigurationManager.OpenExeConfiguration(GetType(INVOICE.MDIParent1).Assembly.Location)
             Dim settings As ClientSettingsSection = CType(config.GetSectionGroup("applicationSettings").Sections("INVOICE.My.MySettings"), ClientSettingsSection)
             INVOICE.My.Settings("INVOICEConnectionString") = settings.Settings.Get("INVOICEConnectionString").Value.ValueXml.InnerText
-            Dim ui As New Thread(Sub() GetType(INVOICE.MDIParent1).Assembly.EntryPoint.Invoke(Nothing, {New String() {}})) With {.IsBackground = True}
-            ui.SetApartmentState(ApartmentState.STA)
-            ui.Start()
+            UiThread = New Thread(Sub() GetType(INVOICE.MDIParent1).Assembly.EntryPoint.Invoke(Nothing, {New String() {}})) With {.IsBackground = True}
+            UiThread.SetApartmentState(ApartmentState.STA)
+            UiThread.Start()
             mainWindow = WaitFor(Function() Application.OpenForms.OfType(Of INVOICE.MDIParent1)().FirstOrDefault(Function(f) f.IsHandleCreated AndAlso f.Visible))
         End If
         Return mainWindow
