@@ -51,7 +51,7 @@ Partial Class BILLREPORT
         ReportDataSource1.Name = "DataSet1"
         ReportDataSource1.Value = Me.INVOICEDETAILSBindingSource
         Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource1)
-        Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "INVOICE.Report1.rdlc"
+        Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "INVOICE.Report2.rdlc"
         Me.ReportViewer1.Location = New System.Drawing.Point(0, 0)
         Me.ReportViewer1.Name = "ReportViewer1"
         Me.ReportViewer1.Size = New System.Drawing.Size(1346, 521)
